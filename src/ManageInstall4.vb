@@ -18,7 +18,7 @@ Public Class ManageInstall4
         Space_Disc.Text = My.Resources.SpaceDisc
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Folder_Button.Click
+    Private Sub Folder_Button_Click(sender As System.Object, e As System.EventArgs) Handles Folder_Button.Click
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Cancelling the dialog keeps whatever path is already in the box.
             Files_Installation.Text = FolderBrowserDialog1.SelectedPath
@@ -30,7 +30,7 @@ Public Class ManageInstall4
         Me.Hide()
     End Sub
 
-    Private Sub Next_Button_Click(sender As System.Object, e As System.EventArgs) Handles Install_Button.Click
+    Private Sub Install_Button_Click(sender As System.Object, e As System.EventArgs) Handles Install_Button.Click
         ManageInstall5.Show()
         ' Hiding rather than closing keeps this instance and its folder text if it is shown again.
         Me.Hide()
