@@ -20,8 +20,7 @@ Public Class InstLange
     End Sub
 
     Private Sub InstLange_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Dim message = MessageBox.Show("Do you want to leave the installer?", "Exit Setup?", MessageBoxButtons.YesNo)
-        If message = DialogResult.No Then
+        If MessageBox.Show("Do you want to leave the installer?", "Exit Setup?", MessageBoxButtons.YesNo) = DialogResult.No Then
             e.Cancel = True
         Else
             System.Windows.Forms.Application.ExitThread()

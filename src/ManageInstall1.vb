@@ -20,8 +20,7 @@ Public Class ManageInstall1
     End Sub
 
     Private Sub Exit_Button_Click(sender As System.Object, e As System.EventArgs) Handles Exit_Button.Click
-        Dim message = MessageBox.Show(My.Resources.ExitSetup, My.Resources.ExitInstaller, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If message = DialogResult.Yes Then
+        If MessageBox.Show(My.Resources.ExitSetup, My.Resources.ExitInstaller, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' No leaves the launcher open; Yes ends the message loop, closing every form on this
             ' thread.
             System.Windows.Forms.Application.ExitThread()

@@ -38,8 +38,7 @@ Public Class ManageInstall4
 
     Private Sub Cancel_Button_Click(sender As System.Object, e As System.EventArgs) Handles Cancel_Button.Click
         ' Only a Yes answer leaves setup; No keeps this page open as it is.
-        Dim exit_setup = MessageBox.Show(My.Resources.ExitSetup, My.Resources.ExitInstaller, MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If exit_setup = Windows.Forms.DialogResult.Yes Then
+        If MessageBox.Show(My.Resources.ExitSetup, My.Resources.ExitInstaller, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' ExitThread ends this thread's message loop and closes every wizard form, not just
             ' this page.
             Application.ExitThread()
